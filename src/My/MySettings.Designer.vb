@@ -66,4 +66,13 @@ Namespace My
             End Get
         End Property
     End Class
+
+    <Global.Microsoft.VisualBasic.HideModuleNameAttribute()>  _
+    Friend Module MySettingsProperty
+        Friend ReadOnly Property Settings() As Global.ICVIEWTRAN_H2O.My.MySettings
+            Get
+                Return Global.ICVIEWTRAN_H2O.My.MySettings.Default
+            End Get
+        End Property
+    End Module
 End Namespace
